@@ -25,9 +25,9 @@ Public Class frmMain
     End Sub
 
     Private Sub btn_set_gp_Click(sender As System.Object, e As System.EventArgs) Handles btn_set_gp.Click
-        ' Requires a selected node. Category nodes carry Tag "0", and only layout leaves carry
+        ' No selected node counts as a category. Category nodes carry Tag "0", and only layout leaves carry
         ' their own number. The Tag string is passed on unchanged.
-        Dim gp As String = CStr(tv_gamepads.SelectedNode.Tag)
+        Dim gp As String = If(tv_gamepads.SelectedNode Is Nothing, "0", CStr(tv_gamepads.SelectedNode.Tag))
         func.setGamepadLayout(gp)
         ' Gives focus back to the tree so the chosen node stays highlighted.
         tv_gamepads.[Select]()

@@ -80,11 +80,13 @@ Public Class JobsTests
     End Sub
 
     <Fact>
-    Public Sub SetRefusesACategoryOrNoPortAndLeavesTheBoard()
+    Public Sub SetRefusesACategoryNoNodeOrNoPortAndLeavesTheBoard()
         Dim form As frmMain = startedForm()
         form.tv_gamepads.SelectedNode = form.tv_gamepads.Nodes(0).Nodes(0).Nodes(1)
         form.btn_set_gp.PerformClick()
         form.tv_gamepads.SelectedNode = form.tv_gamepads.Nodes(2)
+        Assert.Equal("Please select a GamepadLayout.", messageBoxTextOf(Sub() form.btn_set_gp.PerformClick()))
+        form.tv_gamepads.SelectedNode = Nothing
         Assert.Equal("Please select a GamepadLayout.", messageBoxTextOf(Sub() form.btn_set_gp.PerformClick()))
         form.tv_gamepads.SelectedNode = form.tv_gamepads.Nodes(1).Nodes(0).Nodes(0)
         form.cb_arduino_port.SelectedIndex = -1
