@@ -1,6 +1,6 @@
 Public Class frmMain
 
-    Private Sub form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         func.init()
     End Sub
 
@@ -12,7 +12,7 @@ Public Class frmMain
         Me.Close()
     End Sub
 
-    Private Sub InfoToolStripMenuItem_Click_1(sender As System.Object, e As System.EventArgs) Handles InfoToolStripMenuItem.Click
+    Private Sub InfoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InfoToolStripMenuItem.Click
         Dim info As String
         Dim version As String = Application.ProductVersion
         info = "Version: " & version & vbCr & vbCr & "This program is used to set the gamepadLayout on Arduinos with ATmega32U4 chipset, which have the Sketch 'GamepadUsbControlPanel' loaded."
